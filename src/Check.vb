@@ -14,7 +14,7 @@ Public Class Check
             Dim last_name As Object
 
             Dim reg_key As RegistryKey
-            reg_key = Registry.LocalMachine
+            reg_key = Registry.CurrentUser
             reg_key = reg_key.OpenSubKey("SOFTWARE\\STREAMLINE MORTGAGE")
             first_name = reg_key.GetValue("first_name")
             last_name = reg_key.GetValue("last_name")

@@ -2,7 +2,9 @@ Public Class Display_Mortgage_1
 
   
     Private Sub Display_Mortgage_1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
+        ' Under Mono no Paint reaches a form that its Dock=Fill grid covers, so the rows are
+        ' built once here as well.
+        Display_Mortgage_1_Paint(Me, Nothing)
     End Sub
 
     ''' <summary>

@@ -1,4 +1,10 @@
 Public Class Display_ap_mortgage
+    Private Sub Display_ap_mortgage_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono no Paint reaches a form that its Dock=Fill grid covers, so the rows are
+        ' built once here as well.
+        Display_ap_mortgage_Paint(Me, Nothing)
+    End Sub
+
     ''' <summary>
     ''' Rebuilds the whole table on every repaint and binds it again, so the grid always shows the
     ''' current contents of variables.additional_payment_mortgage.

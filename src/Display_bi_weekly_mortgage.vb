@@ -1,5 +1,11 @@
 Public Class Display_bi_weekly_mortgage
 
+    Private Sub Display_bi_weekly_mortgage_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono no Paint reaches a form that its Dock=Fill grid covers, so the rows are
+        ' built once here as well.
+        Display_bi_weekly_mortgage_Paint(Me, Nothing)
+    End Sub
+
     ''' <summary>
     ''' Rebuilds the table from variables.bi_weekly_payment_mortgage on every repaint and binds it
     ''' again, so later changes to the array show on the next repaint.

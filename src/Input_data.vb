@@ -208,7 +208,7 @@ Public Class input_data
     End Sub
 
     Private Sub ImportBankStatementToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportBankStatementToolStripMenuItem.Click
-        Import_account_statement.Show()
+        Import_account_statement.Show(Now.Date.AddMonths(-1))
     End Sub
 
     Private Sub input_data_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -100,7 +100,11 @@ Public Class config
             & " This value is used to calculate the best time to make each Reoccuring Deposit"
     End Sub
 
-    Private Sub config_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
+    ''' <summary>
+    ''' Fills the boxes each time the form becomes the active child, not on every repaint: under
+    ''' Mono pressing a button repaints the form and would undo what was typed.
+    ''' </summary>
+    Private Sub config_Paint(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         txt_initial_deposit.Text = Initial_deposit_ratio
         txt_reoccuring_deposit.Text = Reoccurring_deposit_ratio
         txt_balance_ratio.Text = Balance_ratio
@@ -150,6 +154,7 @@ Public Class config
         mdi_main.save_text()
         btn_update.Enabled = True
         btn_update.Text = "Update"
+        summary.Activate()
         summary.WindowState = FormWindowState.Maximized
         summary.Refresh()
         summary.Show()

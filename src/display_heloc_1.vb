@@ -2,7 +2,9 @@ Public Class display_heloc_1
 
     
     Private Sub display_heloc_1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
+        ' Under Mono no Paint reaches a form that its Dock=Fill grid covers, so the rows are
+        ' built once here as well.
+        display_heloc_1_Paint(Me, Nothing)
     End Sub
 
     ''' <summary>

@@ -193,9 +193,12 @@ Public Class mdi_main
                 interest_saved = "0"
                 years_saved = "0"
                 interest_paid = "$0.00"
-                ' This exits before the rate and payment step at the end, so on this path rate,
-                ' payment, monthly_rate and heloc_daily_rate are not set. The defaults are also
-                ' kept as formatted strings such as "$250,000".
+                ' The rate and payment step at the end is skipped on this path, so it is done
+                ' here from the defaults.
+                rate = Mort_rate / 12 / 100
+                payment = FormatCurrency(Math.Round(-Pmt(rate, (Term * 12), Loan_amount, 0, DueDate.EndOfPeriod), 2), 2)
+                monthly_rate = Heloc_rate / 12 / 100
+                heloc_daily_rate = Heloc_rate / 365
                 Exit Function
             End If
         Catch ex As Exception
@@ -395,9 +398,11 @@ Public Class mdi_main
 
     ''' <summary>
     ''' Maximized is set before Show, so the child fills the MDI client area. BringToFront also
-    ''' raises a child that is already open.
+    ''' raises a child that is already open. Activate comes first: under Mono a child that is not
+    ''' active when it is maximized keeps a title-bar size.
     ''' </summary>
     Public Function open_form(ByVal form_name As Form)
+        form_name.Activate()
         form_name.WindowState = FormWindowState.Maximized
         form_name.BringToFront()
         form_name.Show()

@@ -725,7 +725,7 @@ Module variables
 
                         If mortgage(row, 16) = 1 Then
                             mortgage(row, 12) = FormatCurrency(mortgage(row, 12))
-                        Else : mortgage(row, 12) = (FormatCurrency(mortgage(row, 12) + mortgage(row, 13)))
+                        Else : mortgage(row, 12) = (FormatCurrency(CDbl(mortgage(row, 12)) + mortgage(row, 13)))
                         End If
 
                         mortgage(row, 14) = (FormatCurrency(mortgage(row, 11) - mortgage(row, 13)))
@@ -792,7 +792,7 @@ Module variables
 
 
                     If mortgage(row, 16) <> 1 Then
-                        mortgage(row, 12) = (FormatCurrency(mortgage(row, 12) + mortgage(row, 13)))
+                        mortgage(row, 12) = (FormatCurrency(CDbl(mortgage(row, 12)) + mortgage(row, 13)))
                     End If
 
 
@@ -938,7 +938,7 @@ Module variables
 
         For row = 1 To (Term * 12)
 
-            If DateDiff("M", additional_payment_mortgage(row, 2), clear_from_date) <= 0 Then 'Cut off at current month
+            If DateDiff("M", mortgage(row, 2), clear_from_date) <= 0 Then 'Cut off at current month
 
                 additional_payment_mortgage(row, 3) = 0
                 additional_payment_mortgage(row, 4) = 0
