@@ -97,8 +97,4 @@ Module TestHelpers
     Function ProgramKey() As RegistryKey
         Return Registry.CurrentUser.CreateSubKey("SOFTWARE\Streamline Mortgage")
     End Function
-
-    Function Money(ByVal value As Object) As Double
-        Return CDbl(value)
-    End Function
 End Module
