@@ -154,11 +154,7 @@ Public Class config
         mdi_main.save_text()
         btn_update.Enabled = True
         btn_update.Text = "Update"
-        summary.Activate()
-        summary.WindowState = FormWindowState.Maximized
-        summary.Refresh()
-        summary.Show()
-        summary.BringToFront()
+        mdi_main.open_form(summary)
 
     End Sub
 End Class
