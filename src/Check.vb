@@ -21,6 +21,7 @@ Public Class Check
             ' A missing value reads as Nothing and joins as empty text; a missing key makes
             ' GetValue throw, and the label keeps its designer text.
             lbl_check_signature.Text = first_name & " " & last_name
+            reg_key.Close()
 
         Catch ex As Exception
             'leave check blank
@@ -28,9 +29,9 @@ Public Class Check
 
         'value* to be displayed as text
         Dim x(5) As String
-        ' The Decimal becomes text in the current culture; only a "." separator yields a second
-        ' element, otherwise the cents stay " Zero ".
-        x = Split(value, ".")
+        ' The amount is written with exactly two decimals and a "." in any culture, so the second
+        ' element always holds the cents: 0.5 gives "0.50".
+        x = Split(value.ToString("0.00", Globalization.CultureInfo.InvariantCulture), ".")
         Dim dollarValue As String = GetFigures(x(0))
         Dim centsValue As String = " Zero "
         If x.Length > 1 Then centsValue = GetFigures(x(1))
@@ -113,6 +114,8 @@ Public Class Check
                 If Int(CDbl(Strings.Right(psString, 1))) > 0 And CDbl(Strings.Left(psString, 1)) > 1 Then GetFigures = GetFigures(CStr(Int(CDbl(Strings.Right(psString, 1)))))
                 If CDbl(Strings.Left(psString, 1)) > 1 Then GetFigures = strFigureB(CStr(Strings.Left(psString, 1))) + GetFigures
                 If CDbl(Strings.Left(psString, 1)) = 1 Then GetFigures = strFigureA(CStr(Strings.Right(psString, 1)))
+                ' A leading zero, as in cents of "05" or "00", reads as the last digit alone.
+                If CDbl(Strings.Left(psString, 1)) = 0 Then GetFigures = strFigure(CStr(Strings.Right(psString, 1)))
             Case 3
                 ' Int drops leading zeros, so the remainder picks the case for its real length;
                 ' "005" recurses as "5".
@@ -145,17 +148,19 @@ Public Class Check
                 If CInt(Strings.Right(psString, 9)) > 0 Then GetFigures = GetFigures(CStr(CInt(Strings.Right(psString, 9))))
                 GetFigures = GetFigures(CStr(Int(CDbl(Strings.Left(psString, 2))))) + strUnit9 + GetFigures
             Case 12
-                If Val(Strings.Right(psString, 11)) > 0 Then GetFigures = GetFigures(CStr(Strings.Right(psString, 11)))
-                GetFigures = GetFigures(CStr(Int(CDbl(Strings.Left(psString, 1))))) + strUnit6 + GetFigures
+                ' From twelve digits on the groups are billions and trillions: the leading three
+                ' digits count billions, and thirteen to fifteen digits count trillions.
+                If Val(Strings.Right(psString, 9)) > 0 Then GetFigures = GetFigures(CStr(Val(Strings.Right(psString, 9))))
+                GetFigures = GetFigures(CStr(Int(CDbl(Strings.Left(psString, 3))))) + strUnit9 + GetFigures
             Case 13
-                If Val(Strings.Right(psString, 11)) > 0 Then GetFigures = GetFigures(CStr(Strings.Right(psString, 11)))
-                GetFigures = GetFigures(CStr(Int(CDbl(Strings.Left(psString, 2))))) + strUnit6 + GetFigures
-            Case 14
-                If Val(Strings.Right(psString, 13)) > 0 Then GetFigures = GetFigures(CStr(Strings.Right(psString, 13)))
+                If Val(Strings.Right(psString, 12)) > 0 Then GetFigures = GetFigures(CStr(Val(Strings.Right(psString, 12))))
                 GetFigures = GetFigures(CStr(Int(CDbl(Strings.Left(psString, 1))))) + strUnit12 + GetFigures
-            Case 15
-                If Val(Strings.Right(psString, 13)) > 0 Then GetFigures = GetFigures(CStr(Strings.Right(psString, 13)))
+            Case 14
+                If Val(Strings.Right(psString, 12)) > 0 Then GetFigures = GetFigures(CStr(Val(Strings.Right(psString, 12))))
                 GetFigures = GetFigures(CStr(Int(CDbl(Strings.Left(psString, 2))))) + strUnit12 + GetFigures
+            Case 15
+                If Val(Strings.Right(psString, 12)) > 0 Then GetFigures = GetFigures(CStr(Val(Strings.Right(psString, 12))))
+                GetFigures = GetFigures(CStr(Int(CDbl(Strings.Left(psString, 3))))) + strUnit12 + GetFigures
         End Select
 
         conversion_back = " " & GetFigures & " "

@@ -42,8 +42,8 @@ Partial Class Display_bi_weekly_mortgage
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(818, 428)
         Me.Controls.Add(Me.DataGridView2)
-        Me.Name = "Display_ap_mortgage"
-        Me.Text = "Display_ap_mortgage"
+        Me.Name = "Display_bi_weekly_mortgage"
+        Me.Text = "Display_bi_weekly_mortgage"
         CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 

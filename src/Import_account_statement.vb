@@ -181,16 +181,20 @@ Public Class Import_account_statement
         Dim Text As String
         Dim control As Char
         Dim counter As Integer = 1
+        ' A new import replaces the rows of an earlier one.
+        Array.Clear(checking_account, 0, checking_account.Length)
         ' The first line of a QIF file is its header, so it is read and dropped before the records
         ' are scanned.
         s = chk_account.ReadLine()
         Try
             Do While chk_account.Peek() <> -1
                 s = Trim(chk_account.ReadLine())
+                ' Blank lines are skipped, and the end of the file also ends the last record.
+                If s = "" Then Continue Do
                 ' Each record ends with a "^" line. D carries the date, P the payee text and T the
                 ' amount. A field missing from a record keeps the value from the previous record.
                 While s <> "^"
-                    control = s.Chars(0)
+                    control = s.PadRight(1).Chars(0)
                     Select Case control
                         Case "D"
                             Date1 = CDate(s.Substring(1))
@@ -202,7 +206,7 @@ Public Class Import_account_statement
                             Amount = s.Substring(1)
 
                     End Select
-                    s = Trim(chk_account.ReadLine())
+                    s = Trim(If(chk_account.ReadLine(), "^"))
                 End While
 
                 ' CHECK IF THE DATE IS GOOD AND FILL SPREADSHEET.
@@ -226,6 +230,10 @@ Public Class Import_account_statement
 
             Loop
         Catch ex As Exception
+            ' An unreadable date or amount, or more than 300 transactions, stops the import; the
+            ' partial totals are not offered for Update.
+            MsgBox("The statement could not be imported: " & ex.Message)
+            Button3.Enabled = False
         End Try
         chk_account.Close()
         create_data()

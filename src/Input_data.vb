@@ -158,12 +158,13 @@ Public Class input_data
             If IsNumeric(txt_heloc_rate.Text) = True Then
                 txt_heloc_rate.Text = FormatNumber(txt_heloc_rate.Text, 4)
                 ' Accepts 1 through 20 inclusive, read as an annual percent.
-                If Val(txt_heloc_rate.Text) < 1 Or Val(txt_heloc_rate.Text) > 20 Then
+                If CDbl(txt_heloc_rate.Text) < 1 Or CDbl(txt_heloc_rate.Text) > 20 Then
                     MsgBox("Please enter a value greater than 1% and less than 20%")
                     txt_heloc_rate.Text = ""
                 End If
             Else
                 MsgBox("Please enter a numeric value")
+                txt_heloc_rate.Text = ""
             End If
         End If
     End Sub
@@ -172,7 +173,7 @@ Public Class input_data
         If txt_monthly_deposit.Text <> "" Then
             If IsNumeric(txt_monthly_deposit.Text) = True Then
                 txt_monthly_deposit.Text = FormatNumber(txt_monthly_deposit.Text, 2)
-                If Val(txt_monthly_deposit.Text) < 1 Or Val(txt_monthly_deposit.Text) > 10000 Then
+                If CDbl(txt_monthly_deposit.Text) < 1 Or CDbl(txt_monthly_deposit.Text) > 10000 Then
                     MsgBox("Please enter a value greater than 1 and less than $10,000")
                     txt_monthly_deposit.Text = ""
                 End If
@@ -182,6 +183,7 @@ Public Class input_data
                 End If
             Else
                 MsgBox("Please enter a numeric value")
+                txt_monthly_deposit.Text = ""
             End If
         End If
     End Sub
@@ -190,7 +192,7 @@ Public Class input_data
         If txt_monthly_bill.Text <> "" Then
             If IsNumeric(txt_monthly_bill.Text) = True Then
                 txt_monthly_bill.Text = FormatNumber(txt_monthly_bill.Text, 2)
-                If Val(txt_monthly_bill.Text) < 1 Or Val(txt_monthly_bill.Text) > 50000 Then
+                If CDbl(txt_monthly_bill.Text) < 1 Or CDbl(txt_monthly_bill.Text) > 50000 Then
                     MsgBox("Please enter a value greater than 1 and less than $50,000")
                     txt_monthly_bill.Text = ""
                 End If
@@ -199,6 +201,7 @@ Public Class input_data
                 End If
             Else
                 MsgBox("Please enter a numeric value")
+                txt_monthly_bill.Text = ""
             End If
         End If
     End Sub

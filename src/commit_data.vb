@@ -125,15 +125,16 @@ Public Class commit_data
 
                 ' The accepted rate range is 1 to 30 percent, applied after rounding to 4
                 ' decimals.
-                If Val(txt_heloc_rate.Text) < 1 Or Val(txt_heloc_rate.Text) > 30 Then
+                If CDbl(txt_heloc_rate.Text) < 1 Or CDbl(txt_heloc_rate.Text) > 30 Then
                     MsgBox("Please enter a value greater than 1% and less than 30%")
                     txt_heloc_rate.Text = ""
                 End If
 
 
             Else
-                ' Non-numeric text stays in the box, and only a message is shown.
+                ' Non-numeric text is cleared like an out-of-range rate, so Commit skips the box.
                 MsgBox("Please enter a numeric value")
+                txt_heloc_rate.Text = ""
             End If
 
         End If
@@ -150,7 +151,7 @@ Public Class commit_data
 
                 ' Deposits must be between 1 and 100,000. Out-of-range input is cleared, and valid
                 ' input is shown as currency.
-                If Val(txt_monthly_deposit.Text) < 1 Or Val(txt_monthly_deposit.Text) > 100000 Then
+                If CDbl(txt_monthly_deposit.Text) < 1 Or CDbl(txt_monthly_deposit.Text) > 100000 Then
                     MsgBox("Please enter a value greater than 1 and less than $100,000")
                     txt_monthly_deposit.Text = ""
                 Else
@@ -158,7 +159,7 @@ Public Class commit_data
                 End If
             Else
                 MsgBox("Please enter a numeric value")
-
+                txt_monthly_deposit.Text = ""
             End If
 
         End If
@@ -173,7 +174,7 @@ Public Class commit_data
                 txt_monthly_bill.Text = FormatNumber(txt_monthly_bill.Text, 2)
 
                 ' Bills use the same 1 to 100,000 range as deposits.
-                If Val(txt_monthly_bill.Text) < 1 Or Val(txt_monthly_bill.Text) > 100000 Then
+                If CDbl(txt_monthly_bill.Text) < 1 Or CDbl(txt_monthly_bill.Text) > 100000 Then
                     MsgBox("Please enter a value greater than 1 and less than $100,000")
                     txt_monthly_bill.Text = ""
 
@@ -182,6 +183,7 @@ Public Class commit_data
                 End If
             Else
                 MsgBox("Please enter a numeric value")
+                txt_monthly_bill.Text = ""
             End If
 
         End If
@@ -329,7 +331,7 @@ Public Class commit_data
                 txt_balance.Text = FormatNumber(txt_balance.Text, 2)
 
                 ' The balance is also limited to the range 1 to 100,000.
-                If Val(txt_balance.Text) < 1 Or Val(txt_balance.Text) > 100000 Then
+                If CDbl(txt_balance.Text) < 1 Or CDbl(txt_balance.Text) > 100000 Then
                     MsgBox("Please enter a value greater than 1 and less than $100,000")
                     txt_balance.Text = ""
                 Else
@@ -337,6 +339,7 @@ Public Class commit_data
                 End If
             Else
                 MsgBox("Please enter a numeric value in the Balance Field")
+                txt_balance.Text = ""
             End If
 
         End If
@@ -353,6 +356,7 @@ Public Class commit_data
                 txt_principal_payment.Text = FormatCurrency(txt_principal_payment.Text)
             Else
                 MsgBox("Please enter a numeric value in the Principal Payment Field")
+                txt_principal_payment.Text = ""
             End If
         End If
     End Sub

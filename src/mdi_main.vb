@@ -292,7 +292,8 @@ Public Class mdi_main
         Catch ex As Exception
             ' Any failed conversion ends the whole read. Values read before the bad line keep
             ' their new values, values after it keep their old ones, and the rate and payment step
-            ' is skipped.
+            ' is skipped. The file is closed, so save_text can write it again.
+            If rdr IsNot Nothing Then rdr.Close()
             MsgBox("File is corrupt or does not exist")
         End Try
     End Function
@@ -451,7 +452,7 @@ Public Class mdi_main
     End Sub
 
     Private Sub UserManualToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserManualToolStripMenuItem.Click
-        Shell("Streamline_Your_Debt.doc")
+        Process.Start("Streamline_Your_Debt.doc")
     End Sub
 
     Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

@@ -182,13 +182,16 @@ Module variables
                 Reoccurring_deposit_ratio = reoccuring_deposit_ratio_backup
                 reoccuring_deposit = (monthly_deposits - Monthly_bills) * Reoccurring_deposit_ratio
                 initial_deposit = (monthly_deposits * Initial_deposit_ratio) - Initial_Heloc_balance
-                If initial_deposit > Heloc_limit Then
+                ' The draw is capped at the unused credit, as in optimize.
+                If initial_deposit > Heloc_limit - Initial_Heloc_balance Then
                     initial_deposit = Heloc_limit - Initial_Heloc_balance
                 End If
-                ' Inputs are cleared only for the wizard. For other callers, the previous trial's
-                ' lump payments stay in column 4 and are reused.
+                ' Every trial starts clean: the wizard clears all inputs, other callers the
+                ' current and later months, as in optimize.
                 If called_from = "Wizard" Then
                     clear_inputs_from_array()
+                Else
+                    clear_array_from_today(Date.Now)
                 End If
                 create_mortgage_array()
 
@@ -204,11 +207,13 @@ Module variables
         Reoccurring_deposit_ratio = current_best_reccuring_deposit_ratio
         reoccuring_deposit = (monthly_deposits - Monthly_bills) * Reoccurring_deposit_ratio
         initial_deposit = (monthly_deposits * Initial_deposit_ratio) - Initial_Heloc_balance
-        If initial_deposit > Heloc_limit Then
+        If initial_deposit > Heloc_limit - Initial_Heloc_balance Then
             initial_deposit = Heloc_limit - Initial_Heloc_balance
         End If
         If called_from = "Wizard" Then
             clear_inputs_from_array()
+        Else
+            clear_array_from_today(Date.Now)
         End If
         create_mortgage_array()
 
@@ -402,6 +407,12 @@ Module variables
 
                 additional_payment_mortgage(row, 7) = FormatCurrency(Round((additional_payment_mortgage(row - 1, 7) - additional_payment_mortgage(row, 6)), 2))
 
+            Else
+                ' A row after payoff is zeroed, so what an earlier, longer run left there is
+                ' neither counted nor carried on.
+                For col As Integer = 3 To 7
+                    additional_payment_mortgage(row, col) = 0
+                Next
             End If
 
             ' Interest and months count only while the balance is positive. Example: 240 counted

@@ -11,11 +11,8 @@ Public Class Wizard
             If Not check_dates() Then
                 Exit Sub
             End If
-            ' The flag is written before any box is parsed. An exception further down still leaves
-            ' it set, and the next Load copies the module-level values back into the boxes.
-            set_first_run()
-            ' This disables the button for the rest of this showing of the form. Load enables it
-            ' again.
+            ' This disables the button while the plan is built; a failure or the next Load enables
+            ' it again.
             Me.OK_Button.Enabled = 0
             ' This puts every non-empty box into one currency or number format before the Format
             ' calls below parse them.
@@ -70,6 +67,8 @@ Public Class Wizard
             If rad_optimize_months.Checked Then
                 optimize("Wizard", "")
             End If
+            ' The flag is written only once every box has been read and the plan built.
+            set_first_run()
 
             summary.WindowState = FormWindowState.Maximized
             summary.BringToFront()
@@ -80,6 +79,8 @@ Public Class Wizard
             If debug Then
                 MsgBox("Error Code: 6")
             End If
+            MsgBox("Please fill out all the fields with numeric values.")
+            Me.OK_Button.Enabled = 1
         End Try
     End Sub
     '-------------------------------------------------------------------------------------------------------------------------------------------------------------------
@@ -143,10 +144,13 @@ Public Class Wizard
             If IsNumeric(txt_HELOC_max.Text) Then
                 txt_HELOC_max.Text = FormatNumber(txt_HELOC_max.Text, 2)
                 ' The limit is the equity. With 300,000 and 250,000 it is 50,000, and an
-                ' out-of-range entry is reset to that equity rather than to 1.
-                If FormatNumber(txt_HELOC_max.Text, 2) < 1 Or FormatNumber(txt_HELOC_max.Text, 2) > FormatNumber(txt_house_value.Text, 2) - FormatNumber(txt_loan_value.Text, 2) Then
-                    MsgBox("Please enter a value greater than 1 and less than house value minus loan value")
-                    txt_HELOC_max.Text = FormatNumber(txt_house_value.Text, 2) - FormatNumber(txt_loan_value.Text, 2)
+                ' out-of-range entry is reset to that equity rather than to 1. The check waits
+                ' until both the house value and the loan are numbers.
+                If IsNumeric(txt_house_value.Text) And IsNumeric(txt_loan_value.Text) Then
+                    If FormatNumber(txt_HELOC_max.Text, 2) < 1 Or FormatNumber(txt_HELOC_max.Text, 2) > FormatNumber(txt_house_value.Text, 2) - FormatNumber(txt_loan_value.Text, 2) Then
+                        MsgBox("Please enter a value greater than 1 and less than house value minus loan value")
+                        txt_HELOC_max.Text = FormatNumber(txt_house_value.Text, 2) - FormatNumber(txt_loan_value.Text, 2)
+                    End If
                 End If
                 txt_HELOC_max.Text = FormatCurrency(txt_HELOC_max.Text, 2)
             Else
@@ -173,10 +177,13 @@ Public Class Wizard
         If txt_Initial_HELOC_Bal.Text <> "" Then
             If IsNumeric(txt_Initial_HELOC_Bal.Text) Then
                 txt_Initial_HELOC_Bal.Text = FormatNumber(txt_Initial_HELOC_Bal.Text, 2)
-                ' An out-of-range balance is reset to the current HELOC maximum text.
-                If txt_Initial_HELOC_Bal.Text < 0 Or CDbl(txt_Initial_HELOC_Bal.Text) > CDbl(FormatNumber(txt_HELOC_max.Text, 2)) Then
-                    MsgBox("Please enter a value greater than 0 and less than Heloc Max Value")
-                    txt_Initial_HELOC_Bal.Text = txt_HELOC_max.Text
+                ' An out-of-range balance is reset to the current HELOC maximum text, once that
+                ' maximum is a number.
+                If IsNumeric(txt_HELOC_max.Text) Then
+                    If txt_Initial_HELOC_Bal.Text < 0 Or CDbl(txt_Initial_HELOC_Bal.Text) > CDbl(FormatNumber(txt_HELOC_max.Text, 2)) Then
+                        MsgBox("Please enter a value greater than 0 and less than Heloc Max Value")
+                        txt_Initial_HELOC_Bal.Text = txt_HELOC_max.Text
+                    End If
                 End If
                 txt_Initial_HELOC_Bal.Text = FormatCurrency(txt_Initial_HELOC_Bal.Text)
             Else
@@ -323,6 +330,7 @@ Public Class Wizard
 
             Dim ThisValue As Object
             ThisValue = regKey.GetValue("First Time Run")
+            regKey.Close()
             ' The flag is written as the string "1", and late binding compares it numerically. A
             ' missing value comes back as Nothing, which is not equal to 1, so it counts as a
             ' first run.

@@ -36,6 +36,9 @@ Public Class ConfigTests
         Click(config, "config_Paint")
         config.rad_deposit_ratio.Checked = True
         config.txt_initial_deposit.Text = "3"
+        ' A repaint keeps what was typed.
+        Run(config, "OnPaint", New PaintEventArgs(Drawing.Graphics.FromImage(New Drawing.Bitmap(1, 1)), Drawing.Rectangle.Empty))
+        Assert.Equal("3", config.txt_initial_deposit.Text)
         Click(config, "Button1_Click")
         Assert.Equal(3000, initial_deposit)
         Assert.Equal("$3,000.00", mortgage(1, 4))

@@ -30,6 +30,16 @@ Public Class PaymentDatesTests
             Assert.Equal(" One Thousand Two Hundred Thirty Four and Fifty Six ", Forms.Check.lbl_text_value.Text)
             Assert.Equal("Ada Lovelace", Forms.Check.lbl_check_signature.Text)
             Assert.Equal("$1234.56", Forms.Check.lbl_dollar_value.Text)
+
+            ' Half a dollar, in a culture that writes a decimal comma.
+            Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+            Try
+                Forms.Check.Show(12.5D, #3/15/2027#)
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+            End Try
+            Assert.Equal(" Twelve and Fifty ", Forms.Check.lbl_text_value.Text)
         Finally
             key.DeleteValue("first_name", False)
             key.DeleteValue("last_name", False)
@@ -39,6 +49,7 @@ Public Class PaymentDatesTests
     <Theory>
     <InlineData("7", " Seven ")>
     <InlineData("15", " Fifteen ")>
+    <InlineData("05", " Five ")>
     <InlineData("42", " Fourty Two ")>
     <InlineData("305", " Three Hundred Five ")>
     <InlineData("2000", " Two Thousand ")>

@@ -17,6 +17,22 @@ Public Class PlanRulesTests
     End Sub
 
     <Fact>
+    Public Sub TheBackupOptimizerDrawsOnlyTheFreeCreditAndStartsEachTrialClean()
+        BuildPlan(100000, 5, 0, 1, limit:=50000)
+        Initial_Heloc_balance = 15000
+        Monthly_bills = 1500
+        when_to_deposit = 4500
+        monthly_rate = 2 / 1200
+        optimize_backup("Wizard")
+        Assert.True(initial_deposit <= 35000)
+        Dim months = total_months
+        Dim lumps = Enumerable.Range(1, 60).Select(Function(row) mortgage(row, 4)).ToArray()
+        optimize_backup("config")
+        Assert.Equal(months, total_months)
+        Assert.Equal(lumps, Enumerable.Range(1, 60).Select(Function(row) mortgage(row, 4)).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub SavingsCountMonthsWhileTheMortgageOrTheHelocOwes()
         BuildPlan(10000, 1, 0, 0)
         For row = 1 To 12

@@ -61,6 +61,10 @@ Public Class ScheduleTests
             biPeriods += 1
         Next
 
+        ' Balances that an earlier, longer plan left after this payoff must not count.
+        For row = 1 To 12
+            additional_payment_mortgage(row, 7) = "$5,000.00"
+        Next
         Click(Forms.mdi_main, "btn_alternative_Click")
         Dim form = Forms.alternatives
         Run(form, "alternatives_Paint", Nothing, Nothing)

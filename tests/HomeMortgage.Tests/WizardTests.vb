@@ -37,6 +37,24 @@ Public Class WizardTests
         Messages(Sub() Click(wizard, "txt_HELOC_max_LostFocus"))
         Assert.Equal("$50,000.00", wizard.txt_HELOC_max.Text)
 
+        ' A maximum before the house value, and a starting balance before the maximum.
+        wizard.txt_house_value.Text = ""
+        wizard.txt_HELOC_max.Text = "60000"
+        Assert.Empty(Messages(Sub() Click(wizard, "txt_HELOC_max_LostFocus")))
+        Assert.Equal("$60,000.00", wizard.txt_HELOC_max.Text)
+        wizard.txt_HELOC_max.Text = ""
+        wizard.txt_Initial_HELOC_Bal.Text = "500"
+        Assert.Empty(Messages(Sub() Click(wizard, "txt_Initial_HELOC_Bal_LostFocus")))
+        Assert.Equal("$500.00", wizard.txt_Initial_HELOC_Bal.Text)
+
+        ' An empty field: the user is told, may try again, and this is still a first run.
+        ' Read under the spelling the wizard writes: Mono keeps one copy of a key per spelling.
+        Dim flag = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("SOFTWARE\Streamline Mortgage\")
+        flag.DeleteValue("First Time Run", False)
+        Assert.Equal({"Please fill out all the fields with numeric values."}, Messages(Sub() Click(wizard, "OK_Button_Click")))
+        Assert.True(wizard.OK_Button.Enabled)
+        Assert.Null(flag.GetValue("First Time Run"))
+
         wizard.txt_mortgage_date.Value = Date.Today
         wizard.txt_HELOC_Date.Value = Date.Today.AddMonths(-1)
         Loan_amount = 1
