@@ -74,10 +74,9 @@ Module variables
             optimize_date = CDate(optimize_date)
         End If
 
-        Dim current_best_initial_deposit_ratio, current_best_reccuring_deposit_ratio, current_best_balance_ratio, created_as_backup, x As Integer
+        Dim current_best_initial_deposit_ratio, current_best_reccuring_deposit_ratio, current_best_balance_ratio, reoccuring_deposit_ratio_backup, x As Integer
 
         Dim Best_time As Double
-        Dim ran_oof As Boolean = False
 
         current_best_initial_deposit_ratio = 0
         current_best_reccuring_deposit_ratio = 0
@@ -102,7 +101,7 @@ Module variables
                 Wizard.ProgressBar2.Increment(1)
                 Wizard.ProgressBar3.Value = 0
             End If
-            For created_as_backup = 1 To 30
+            For reoccuring_deposit_ratio_backup = 1 To 30
 
                 If called_from = "config" Then
                     config.ProgressBar3.Increment(1)
@@ -110,7 +109,7 @@ Module variables
                     Wizard.ProgressBar3.Increment(1)
                 End If
 
-                Reoccurring_deposit_ratio = created_as_backup
+                Reoccurring_deposit_ratio = reoccuring_deposit_ratio_backup
                 reoccuring_deposit = (monthly_deposits - Monthly_bills) * Reoccurring_deposit_ratio
                 initial_deposit = 1000 * Initial_deposit_ratio
 
@@ -151,7 +150,6 @@ Module variables
 
         If initial_deposit >= Heloc_limit - Initial_Heloc_balance Then
             initial_deposit = Heloc_limit - Initial_Heloc_balance
-            ran_oof = True
         End If
 
         when_to_deposit = (monthly_deposits + (monthly_deposits - Monthly_bills)) * Balance_ratio
@@ -232,7 +230,7 @@ Module variables
         Dim Best_interest As Double = 0
 
         Dim myWriter As System.IO.StreamWriter = System.IO.File.CreateText(Directory_path & "\debug.log")
-        Dim ran_oof As Boolean = False
+        Dim ran_out_of_credit As Boolean = False
 
         Wizard.ProgressBar2.Maximum = (Heloc_limit / 1000)
         Wizard.ProgressBar2.Value = 0
@@ -244,7 +242,7 @@ Module variables
             Wizard.ProgressBar2.Increment(1)
             Wizard.ProgressBar3.Value = 0
 
-            ran_oof = False
+            ran_out_of_credit = False
             For reoccuring_deposit_ratio_backup = 1 To 30
 
                 Wizard.ProgressBar3.Increment(1)
@@ -256,7 +254,7 @@ Module variables
 
                 If initial_deposit >= Heloc_limit - Initial_Heloc_balance Then
                     initial_deposit = Heloc_limit - Initial_Heloc_balance
-                    ran_oof = True
+                    ran_out_of_credit = True
                 End If
                 clear_inputs_from_array()
                 create_mortgage_array()
@@ -270,7 +268,7 @@ Module variables
                 End If
                 ' Once the draw reaches the credit cap, the remaining recurring multipliers for
                 ' this step are skipped.
-                If ran_oof = True Then
+                If ran_out_of_credit = True Then
                     Exit For
                 End If
             Next
@@ -714,14 +712,14 @@ Module variables
                         ' ends with monthly_rate.
                         If mortgage(row, 15) > 0 Then
                             If mortgage(row, 16) <> 1 Then
-                                mortgage(row, 15) = CDbl(monthly_rate)
+                                mortgage(row, 15) = monthly_rate
                             Else
                                 mortgage(row, 15) = CDbl(mortgage(row, 15))
                             End If
 
                         ElseIf monthly_rate = CDbl(mortgage(row - 1, 15)) Then
                             mortgage(row, 15) = CDbl(mortgage(row - 1, 15))
-                        Else : mortgage(row, 15) = CDbl(monthly_rate)
+                        Else : mortgage(row, 15) = monthly_rate
                         End If
 
                         If mortgage(row, 16) <> 1 Then
@@ -792,7 +790,7 @@ Module variables
 
 
                     If mortgage(row, 16) <> 1 Then
-                        mortgage(row, 15) = CDbl(monthly_rate)
+                        mortgage(row, 15) = monthly_rate
                     Else : mortgage(row, 15) = CDbl(mortgage(row, 15))
                     End If
 
@@ -869,23 +867,23 @@ Module variables
         ' The count covers every month the mortgage still owes, plus the months after payoff while
         ' the HELOC still owes. Example: mortgage cleared after 150 months and the HELOC 12 months
         ' later gives total_months 162, months_saved 198 and years_saved 16.5.
-        Dim row, mortgage_balance_not_zero, heloc_balance_not_zero As Integer
-        mortgage_balance_not_zero = 0
+        Dim row, heloc_balance_not_zero, mortgage_balance_not_zero As Integer
         heloc_balance_not_zero = 0
+        mortgage_balance_not_zero = 0
         total_months = 0
 
         For row = 1 To (Term * 12)
             If mortgage(row, 7) > 0 And mortgage(row, 12) <= 0 Then
-                heloc_balance_not_zero = heloc_balance_not_zero + 1
-            ElseIf mortgage(row, 7) > 0 And mortgage(row, 12) > 0 Then
-                heloc_balance_not_zero = heloc_balance_not_zero + 1
-            ElseIf mortgage(row, 7) <= 0 And mortgage(row, 12) > 0 Then
                 mortgage_balance_not_zero = mortgage_balance_not_zero + 1
+            ElseIf mortgage(row, 7) > 0 And mortgage(row, 12) > 0 Then
+                mortgage_balance_not_zero = mortgage_balance_not_zero + 1
+            ElseIf mortgage(row, 7) <= 0 And mortgage(row, 12) > 0 Then
+                heloc_balance_not_zero = heloc_balance_not_zero + 1
             End If
         Next
 
-        years_saved = Term - ((heloc_balance_not_zero + mortgage_balance_not_zero) / 12)
-        total_months = heloc_balance_not_zero + mortgage_balance_not_zero
+        years_saved = Term - ((mortgage_balance_not_zero + heloc_balance_not_zero) / 12)
+        total_months = mortgage_balance_not_zero + heloc_balance_not_zero
         months_saved = (Term * 12) - total_months
 
 
@@ -913,7 +911,7 @@ Module variables
     ''' bills and rate. Column 16 flags and the computed columns are left alone.
     ''' </summary>
     Public Function clear_inputs_from_array()
-        Dim row, col As Integer
+        Dim row As Integer
         For row = 1 To (Term * 12)
 
             mortgage(row, 4) = 0 'additional payment
@@ -930,7 +928,7 @@ Module variables
     ''' </summary>
     Public Function clear_array_from_today(ByVal clear_from_date As Date)
 
-        Dim row, col As Integer
+        Dim row As Integer
 
         For row = 1 To (Term * 12)
 
@@ -963,7 +961,7 @@ Module variables
 
     End Function
     Public Function clear_array_from_next_month()
-        Dim row, col As Integer
+        Dim row As Integer
 
         For row = 1 To (Term * 12)
 
