@@ -211,8 +211,6 @@ Public Class mdi_main
         Try
             rdr = System.IO.File.OpenText(Directory_path & "\mydata.ini")
             'Read the information
-            Dim array(1) As Object 'split array for reading the ini file in the below Loop
-
             'This runs Until all the data is assigned
             While rdr.Peek() <> -1
                 'Seperates the values from the names
@@ -303,11 +301,7 @@ Public Class mdi_main
     End Sub
 
     Private Sub StartupWizardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartupWizardToolStripMenuItem.Click
-        Dim DR As Windows.Forms.DialogResult
-
-        DR = Wizard.ShowDialog
-        If DR = Windows.Forms.DialogResult.OK Then
-        End If
+        Wizard.ShowDialog()
         ' This runs whatever the wizard returns, Cancel included, so the current values are always
         ' written.
         save_text()
@@ -315,13 +309,13 @@ Public Class mdi_main
     End Sub
 
     Public Function save_text()
-        Dim streamwriter As StreamWriter
+        Dim table_writer As StreamWriter
         Dim i As Integer
-        Dim Streamwrite As StreamWriter
+        Dim data_writer As StreamWriter
         ' CreateText overwrites an existing file, so the previous contents of both files are gone
         ' as soon as these lines run.
-        streamwriter = System.IO.File.CreateText(Directory_path & "\table.ini")
-        Streamwrite = System.IO.File.CreateText(Directory_path & "\mydata.ini")
+        table_writer = System.IO.File.CreateText(Directory_path & "\table.ini")
+        data_writer = System.IO.File.CreateText(Directory_path & "\mydata.ini")
 
         With SaveFileDialog1
 
@@ -330,35 +324,35 @@ Public Class mdi_main
                 ' One line per month for Term * 12 months, so 30 gives 360 lines. Columns 6 and 7
                 ' use the regional default digits (-1). Fields are in column order, matching what
                 ' GetFileContents reads back.
-                streamwriter.WriteLine(mortgage(i, 1) & "|" & mortgage(i, 2) & "|" & mortgage(i, 3) & "|" & mortgage(i, 4) & "|" & mortgage(i, 5) & "|" & FormatCurrency(mortgage(i, 6), -1, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault) & "|" & FormatCurrency(mortgage(i, 7), -1, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault) & "|" & mortgage(i, 8) & "|" & mortgage(i, 9) & "|" & mortgage(i, 10) & "|" & mortgage(i, 11) & "|" & mortgage(i, 12) & "|" & mortgage(i, 13) & "|" & mortgage(i, 14) & "|" & mortgage(i, 15) & "|" & mortgage(i, 16))
+                table_writer.WriteLine(mortgage(i, 1) & "|" & mortgage(i, 2) & "|" & mortgage(i, 3) & "|" & mortgage(i, 4) & "|" & mortgage(i, 5) & "|" & FormatCurrency(mortgage(i, 6), -1, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault) & "|" & FormatCurrency(mortgage(i, 7), -1, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault) & "|" & mortgage(i, 8) & "|" & mortgage(i, 9) & "|" & mortgage(i, 10) & "|" & mortgage(i, 11) & "|" & mortgage(i, 12) & "|" & mortgage(i, 13) & "|" & mortgage(i, 14) & "|" & mortgage(i, 15) & "|" & mortgage(i, 16))
             Next
-            streamwriter.Close()
+            table_writer.Close()
 
             'Save the data table to mydata.ini
-            Streamwrite.WriteLine("Loan Amount" & "|" & FormatCurrency(Loan_amount, 0, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault))
-            Streamwrite.WriteLine("Initial Heloc Balance" & "|" & FormatCurrency(Initial_Heloc_balance, 0, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault))
-            Streamwrite.WriteLine("Monthly Bills" & "|" & FormatCurrency(Monthly_bills, 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault))
-            Streamwrite.WriteLine("Heloc Limit" & "|" & FormatCurrency(Heloc_limit, 0, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault))
-            Streamwrite.WriteLine("Heloc Rate" & "|" & FormatNumber(Heloc_rate, 3, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault))
-            Streamwrite.WriteLine("Heloc Begin Date" & "|" & FormatDateTime(Heloc_begin_date, DateFormat.GeneralDate))
-            Streamwrite.WriteLine("Monthly Deposit" & "|" & FormatCurrency(monthly_deposits, 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault))
-            Streamwrite.WriteLine("House Value" & "|" & FormatCurrency(House_value, 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault))
-            Streamwrite.WriteLine("Mort Rate" & "|" & Mort_rate)
-            Streamwrite.WriteLine("Term" & "|" & FormatNumber(Term, 0, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault))
-            Streamwrite.WriteLine("Mortgage Start Date" & "|" & FormatDateTime(mortgage_start_date, DateFormat.GeneralDate))
-            Streamwrite.WriteLine("Initial Deposit Ratio" & "|" & Initial_deposit_ratio)
-            Streamwrite.WriteLine("Initial Deposit" & "|" & initial_deposit)
-            Streamwrite.WriteLine("Reoccuring Deposit Ratio" & "|" & Reoccurring_deposit_ratio)
-            Streamwrite.WriteLine("Reoccuring Deposit" & "|" & reoccuring_deposit)
-            Streamwrite.WriteLine("Balance Ratio" & "|" & Balance_ratio)
-            Streamwrite.WriteLine("When to Deposit" & "|" & when_to_deposit)
-            Streamwrite.WriteLine("Total Months" & "|" & total_months)
-            Streamwrite.WriteLine("Months Saved" & "|" & months_saved)
-            Streamwrite.WriteLine("Total Additional" & "|" & total_additional)
-            Streamwrite.WriteLine("Interest Saved" & "|" & interest_saved)
-            Streamwrite.WriteLine("Years Saved" & "|" & years_saved)
-            Streamwrite.WriteLine("Interest Paid" & "|" & FormatCurrency(interest_paid, -1, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault))
-            Streamwrite.Close()
+            data_writer.WriteLine("Loan Amount" & "|" & FormatCurrency(Loan_amount, 0, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault))
+            data_writer.WriteLine("Initial Heloc Balance" & "|" & FormatCurrency(Initial_Heloc_balance, 0, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault))
+            data_writer.WriteLine("Monthly Bills" & "|" & FormatCurrency(Monthly_bills, 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault))
+            data_writer.WriteLine("Heloc Limit" & "|" & FormatCurrency(Heloc_limit, 0, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault))
+            data_writer.WriteLine("Heloc Rate" & "|" & FormatNumber(Heloc_rate, 3, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault))
+            data_writer.WriteLine("Heloc Begin Date" & "|" & FormatDateTime(Heloc_begin_date, DateFormat.GeneralDate))
+            data_writer.WriteLine("Monthly Deposit" & "|" & FormatCurrency(monthly_deposits, 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault))
+            data_writer.WriteLine("House Value" & "|" & FormatCurrency(House_value, 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault))
+            data_writer.WriteLine("Mort Rate" & "|" & Mort_rate)
+            data_writer.WriteLine("Term" & "|" & FormatNumber(Term, 0, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault))
+            data_writer.WriteLine("Mortgage Start Date" & "|" & FormatDateTime(mortgage_start_date, DateFormat.GeneralDate))
+            data_writer.WriteLine("Initial Deposit Ratio" & "|" & Initial_deposit_ratio)
+            data_writer.WriteLine("Initial Deposit" & "|" & initial_deposit)
+            data_writer.WriteLine("Reoccuring Deposit Ratio" & "|" & Reoccurring_deposit_ratio)
+            data_writer.WriteLine("Reoccuring Deposit" & "|" & reoccuring_deposit)
+            data_writer.WriteLine("Balance Ratio" & "|" & Balance_ratio)
+            data_writer.WriteLine("When to Deposit" & "|" & when_to_deposit)
+            data_writer.WriteLine("Total Months" & "|" & total_months)
+            data_writer.WriteLine("Months Saved" & "|" & months_saved)
+            data_writer.WriteLine("Total Additional" & "|" & total_additional)
+            data_writer.WriteLine("Interest Saved" & "|" & interest_saved)
+            data_writer.WriteLine("Years Saved" & "|" & years_saved)
+            data_writer.WriteLine("Interest Paid" & "|" & FormatCurrency(interest_paid, -1, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault))
+            data_writer.Close()
         End With
     End Function
 

@@ -13,11 +13,11 @@ Public Class Wizard
             End If
             ' This disables the button while the plan is built; a failure or the next Load enables
             ' it again.
-            Me.OK_Button.Enabled = 0
+            Me.OK_Button.Enabled = False
             ' This puts every non-empty box into one currency or number format before the Format
             ' calls below parse them.
             format_text_boxes()
-            term = FormatNumber(txt_length.Text)
+            Term = FormatNumber(txt_length.Text)
             Mort_rate = FormatNumber(txt_rate.Text, 3)
             ' This converts the annual percent to a monthly fraction, for example 6.125 to about
             ' 0.0051042.
@@ -38,7 +38,7 @@ Public Class Wizard
             ' Pmt returns a negative amount for a positive loan, so it is negated. With 250,000 at
             ' 6.125% over 30 years (rate about 0.0051042, 360 periods) the payment is about
             ' 1,519.03.
-            payment = FormatCurrency(Math.Round(-Pmt(rate, term * 12, Loan_amount, 0, DueDate.EndOfPeriod), 2), 2)
+            payment = FormatCurrency(Math.Round(-Pmt(rate, Term * 12, Loan_amount, 0, DueDate.EndOfPeriod), 2), 2)
             Initial_deposit_ratio = 1
             Reoccurring_deposit_ratio = 13
             Balance_ratio = 1
@@ -80,7 +80,7 @@ Public Class Wizard
                 MsgBox("Error Code: 6")
             End If
             MsgBox("Please fill out all the fields with numeric values.")
-            Me.OK_Button.Enabled = 1
+            Me.OK_Button.Enabled = True
         End Try
     End Sub
     '-------------------------------------------------------------------------------------------------------------------------------------------------------------------
@@ -226,7 +226,7 @@ Public Class Wizard
         ProgressBar2.Value = 0
         ProgressBar3.Value = 0
 
-        OK_Button.Enabled = 1
+        OK_Button.Enabled = True
 
 
         ' is_this_first_run returns True as -1 and False as 0, so Not still flips the result
@@ -234,7 +234,7 @@ Public Class Wizard
         If Not is_this_first_run() Then
             txt_house_value.Text = House_value
             txt_loan_value.Text = Loan_amount
-            txt_length.Text = term
+            txt_length.Text = Term
             txt_rate.Text = Mort_rate
             ' This converts the short-date string saved by OK_Button_Click back into a date.
             txt_mortgage_date.Value = mortgage_start_date
@@ -253,10 +253,9 @@ Public Class Wizard
     Private Sub set_first_run()
         Try
             ''here I try to add the key. It may exist so I trap the exception if it happens and do nothing
-            Dim subKey As Boolean
             ' Registry key names are case-insensitive, so this is the same key that
             ' is_this_first_run reads.
-            subKey = WriteToRegistry(Microsoft.Win32.RegistryHive.CurrentUser, "SOFTWARE\Streamline Mortgage\", "First Time Run", "1")
+            WriteToRegistry(Microsoft.Win32.RegistryHive.CurrentUser, "SOFTWARE\Streamline Mortgage\", "First Time Run", "1")
         Catch ex As Exception
             If debug Then
                 MsgBox("Error Code: Failed to create registry key")
