@@ -104,7 +104,7 @@ Public Class config
     ''' Fills the boxes each time the form becomes the active child, not on every repaint: under
     ''' Mono pressing a button repaints the form and would undo what was typed.
     ''' </summary>
-    Private Sub config_Paint(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    Private Sub config_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         txt_initial_deposit.Text = Initial_deposit_ratio
         txt_reoccuring_deposit.Text = Reoccurring_deposit_ratio
         txt_balance_ratio.Text = Balance_ratio

@@ -33,7 +33,7 @@ Public Class ConfigTests
         BuildPlan(100000, 5, 0, 0)
         Dim before = mortgage(1, 7)
         Dim config = Forms.config
-        Click(config, "config_Paint")
+        Click(config, "config_Activated")
         config.rad_deposit_ratio.Checked = True
         config.txt_initial_deposit.Text = "3"
         ' A repaint keeps what was typed.
@@ -46,7 +46,7 @@ Public Class ConfigTests
 
         Initial_Heloc_balance = 1500
         config = Forms.config
-        Click(config, "config_Paint")
+        Click(config, "config_Activated")
         config.rad_deposit_ratio.Checked = True
         config.txt_initial_deposit.Text = "9"
         Click(config, "Button1_Click")
