@@ -13,7 +13,7 @@ Public Class Import_account_statement
     ''' The month must be stored before the form is used, because the import keeps only transactions
     ''' from that month.
     ''' </summary>
-    Public Sub Show(ByVal date_to_import As Date)
+    Public Overloads Sub Show(ByVal date_to_import As Date)
         ' Display the real statement in import csv format.
         current_date = date_to_import
         MyBase.Show()
@@ -23,8 +23,6 @@ Public Class Import_account_statement
         ' Create a table for the Dataset.
         Dim table As New DataTable("Account")
 
-        Dim id As Integer
-        id = 0
         Dim dateCol As New DataColumn("Date")
         dateCol.DataType = Type.GetType("System.String")
         table.Columns.Add(dateCol)
@@ -51,11 +49,9 @@ Public Class Import_account_statement
             table.Rows.Add(newRow)
         Next
 
-        Dim empSet As New DataSet()
-
         ' Create a dataset and add the table.
-        empSet = New DataSet
-        empSet.Tables.Add(table)
+        Dim accountSet As New DataSet()
+        accountSet.Tables.Add(table)
 
         ' Bind to control.
 
@@ -177,8 +173,8 @@ Public Class Import_account_statement
 
         ' Variables for transaction.
         Dim Amount As String
-        Dim Date1 As Date
-        Dim Text As String
+        Dim transaction_date As Date
+        Dim payee As String
         Dim control As Char
         Dim counter As Integer = 1
         ' A new import replaces the rows of an earlier one.
@@ -197,10 +193,10 @@ Public Class Import_account_statement
                     control = s.PadRight(1).Chars(0)
                     Select Case control
                         Case "D"
-                            Date1 = CDate(s.Substring(1))
+                            transaction_date = CDate(s.Substring(1))
 
                         Case "P"
-                            Text = s.Substring(1)
+                            payee = s.Substring(1)
 
                         Case "T"
                             Amount = s.Substring(1)
@@ -211,12 +207,12 @@ Public Class Import_account_statement
 
                 ' CHECK IF THE DATE IS GOOD AND FILL SPREADSHEET.
                 ' If the month of import_date = current date then insert the line.
-                Dim num_mths As Double = DateDiff("M", Date1, current_date)
+                Dim num_mths As Double = DateDiff("M", transaction_date, current_date)
 
                 If num_mths = 0 Then
 
-                    checking_account(counter, 1) = Date1
-                    checking_account(counter, 6) = Text
+                    checking_account(counter, 1) = transaction_date
+                    checking_account(counter, 6) = payee
                     ' Zero and positive amounts are deposits. Negative ones go to the withdrawal
                     ' column with the minus sign removed, so "-45.20" is stored as 45.20.
                     If CDbl(Amount) >= 0 Then

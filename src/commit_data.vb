@@ -5,16 +5,15 @@ Public Class commit_data
 
     Private Sub btn_update_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_update.Click
         ' -1 marks a box left empty. Only a value other than -1 is written back into the array.
-        Dim principal_orig As Double = -1
+        Dim monthly_deposit_orig As Double = -1
         Dim principal_outstanding_orig As Double = -1
         Dim monthly_bill_orig As Double = -1
-        Dim heloc_rate_orig As Double = -1
-        Dim temp_double As Double = -1
+        Dim principal_payment_orig As Double = -1
         Dim x As Integer = 0
         clear_array_from_today(current_date)
         'Check to see if boxes are empty--------------------------
         If txt_monthly_deposit.Text <> "" Then
-            principal_orig = FormatCurrency(txt_monthly_deposit.Text)
+            monthly_deposit_orig = FormatCurrency(txt_monthly_deposit.Text)
         End If
 
         If txt_monthly_bill.Text <> "" Then
@@ -26,7 +25,7 @@ Public Class commit_data
         End If
 
         If txt_principal_payment.Text <> "" Then
-            temp_double = FormatCurrency(txt_principal_payment.Text)
+            principal_payment_orig = FormatCurrency(txt_principal_payment.Text)
         End If
 
         'Place Data into Array___________________________________
@@ -43,8 +42,8 @@ Public Class commit_data
             End If
         End If
 
-        If principal_orig <> -1 Then
-            If principal_orig > 0 Then
+        If monthly_deposit_orig <> -1 Then
+            If monthly_deposit_orig > 0 Then
                 For x = 1 To (Term * 12)
                     If DateDiff("M", mortgage(x, 2), current_date) = 0 Then
                         mortgage(x, 9) = FormatCurrency(txt_monthly_deposit.Text)
@@ -76,7 +75,7 @@ Public Class commit_data
         End If
 
         ' Unlike the other fields, the principal payment is written even when it is zero.
-        If temp_double <> -1 Then
+        If principal_payment_orig <> -1 Then
             For x = 1 To (Term * 12)
                 If DateDiff("M", mortgage(x, 2), current_date) = 0 Then
                     mortgage(x, 4) = FormatCurrency(txt_principal_payment.Text)
@@ -88,7 +87,7 @@ Public Class commit_data
 
         For x = 1 To (Term * 12)
             If DateDiff("M", mortgage(x, 2), current_date) = 0 Then
-                mortgage(x, 16) = CStr(1)
+                mortgage(x, 16) = "1"
             End If
 
         Next
@@ -214,7 +213,7 @@ Public Class commit_data
 
     Function find_uncommitted_data() 'Check to see if old data is still there--------------------
         Dim x As Integer = 0
-        Dim temp_bol As Boolean = False
+        Dim found_uncommitted As Boolean = False
 
         For x = 1 To (Term * 12)
 
@@ -231,7 +230,7 @@ Public Class commit_data
                 txt_heloc_rate.Text = FormatNumber((mortgage(x, 15) * 12 * 100), 3)
                 txt_balance.Text = FormatCurrency(mortgage(x, 12))
                 txt_principal_payment.Text = FormatCurrency(mortgage(x, 4))
-                temp_bol = True
+                found_uncommitted = True
                 ' current_date is the only link between the loaded row and the commit.
                 ' btn_update_Click writes back to whichever rows share this month.
                 current_date = FormatDateTime(CDate(mortgage(x, 2)), DateFormat.GeneralDate)
@@ -243,7 +242,7 @@ Public Class commit_data
         Next
         ' False leaves the boxes as they were. The Load handler has already cleared them in that
         ' case.
-        Return temp_bol
+        Return found_uncommitted
 
 
     End Function
