@@ -68,7 +68,6 @@ Public Class Display_Mortgage_1
 
         Next
         Dim ds As New DataSet()
-        ds = New DataSet()
         ds.Tables.Add(mortgage)
         Me.DataGridView1.DataSource = mortgage
 

@@ -68,7 +68,6 @@ Public Class Display_ap_mortgage
         Next
 
         Dim ds As New DataSet()
-        ds = New DataSet()
         ' The table now belongs to ds and cannot be added to another DataSet.
         ds.Tables.Add(ap_mortgage)
         Me.DataGridView2.DataSource = ap_mortgage

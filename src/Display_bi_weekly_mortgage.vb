@@ -66,7 +66,6 @@ Public Class Display_bi_weekly_mortgage
 
         Next
         Dim ds As New DataSet()
-        ds = New DataSet()
         ds.Tables.Add(bi_weekly_mortgage)
         Me.DataGridView2.DataSource = bi_weekly_mortgage
 

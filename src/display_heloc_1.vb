@@ -76,7 +76,6 @@ Public Class display_heloc_1
 
         Next
         Dim ds As New DataSet()
-        ds = New DataSet()
         ds.Tables.Add(mortgage)
         Me.DataGridView1.DataSource = mortgage
         ' Runs after binding so column widths are measured from the new rows.

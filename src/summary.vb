@@ -20,9 +20,6 @@ Public Class summary
     End Sub
     Public Function calculate_payments_left()
 
-        Dim payments_left
-        Dim count As Integer = 0
-
     End Function
 
     ''' <summary>
